@@ -1,0 +1,73 @@
+Imports Microsoft.Win32
+''' <summary>
+''' Reading uses CreateSubKey too, so the per-user key is created if missing and a never-written
+''' setting reads back as Nothing instead of failing.
+''' </summary>
+Module registryfunctions
+    Dim regKey As Microsoft.Win32.RegistryKey
+    Dim regSubKey As Microsoft.Win32.RegistryKey
+    Public Sub WriteToRegistry(ByVal Keyname, ByVal Value)
+        regKey = Registry.CurrentUser
+        regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
+        regSubKey.SetValue(Keyname, Value)
+    End Sub
+
+    Public Function ReadFromRegistry(ByVal KeyName)
+        regKey = Registry.CurrentUser
+        regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
+        Return regSubKey.GetValue(KeyName)
+    End Function
+    Public Function CheckFormat(ByVal KeyInfo)
+        ' Only the exact text "Checked" gives 1; anything else, including Nothing, gives 0.
+        If KeyInfo = "Checked" Then
+            Return 1
+        Else
+            Return 0
+        End If
+    End Function
+    Public ResultMsg As String
+    Public Function DeleteFile(ByVal FileName)
+        If System.IO.File.Exists(FileName) Then
+            System.IO.File.Delete(FileName)
+            ' Each entry starts with CR LF and is appended, so the log grows until ResultMsg is
+            ' reset elsewhere.
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + FileName)
+        Else
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " + FileName)
+
+
+        End If
+    End Function
+    Public Function DeleteFolder2(ByVal FolderName)
+        If System.IO.Directory.Exists(FolderName) Then
+            ' This non-recursive delete only removes an empty folder.
+            System.IO.Directory.Delete(FolderName)
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + FolderName)
+        Else
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " + FolderName)
+
+
+        End If
+
+    End Function
+    Public Function DeleteFolder(ByVal strPath As String) As Boolean
+        If System.IO.Directory.Exists(strPath) Then
+
+            ' The log line reflects whether the folder existed beforehand; the Boolean result
+            ' reports whether the recursive delete succeeded.
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + strPath)
+        Else
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " & strPath)
+
+        End If
+        Dim objDirectory As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(strPath)
+        Try
+            objDirectory.Delete(True)
+            Return True
+        Catch
+            Return False
+        End Try
+
+
+    End Function
+End Module
