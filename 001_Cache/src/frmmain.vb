@@ -31,7 +31,7 @@ Public Class frmmain
     Protected Overrides Sub OnMouseDown(ByVal e As System.Windows.Forms.MouseEventArgs)
         MyBase.OnMouseDown(e)
 
-        Dim startdrag As Boolean
+        Dim startdrag As Boolean = True
 
         ' A press inside _rec never starts a drag. The pointer is converted to client coordinates
         ' because that is what _rec uses.
@@ -79,7 +79,7 @@ Public Class frmmain
     ''' Keys that are missing get a default before they are read, so the reads below never return
     ''' Nothing.
     ''' </summary>
-    Private Sub frmmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not registryfunctions.ReadFromRegistry("CachePath") Is Nothing Then
             txt_path.Text = registryfunctions.ReadFromRegistry("CachePath")
         Else
@@ -245,7 +245,7 @@ Public Class frmmain
     ''' <summary>
     ''' Saves the path and every option state for the next run.
     ''' </summary>
-    Private Sub frmmain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmmain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         If Not IsNothing(F2) Then
             F2.Close()
             If F2.IsDisposed Then F2.Close()

@@ -93,15 +93,14 @@ Public Class frmoptions
         If ReadFromRegistry("Auto_DisplayResults") Is Nothing Then
             WriteToRegistry("Auto_DisplayResults", "Checked")
         End If
-        ' Registry value names are case-insensitive, so this reads the value written above as
-        ' "Auto_DisplayResults".
-        o_results.CheckState = CheckFormat(ReadFromRegistry("auto_displayresults"))
+        ' Read under the same spelling it is written with: value names can be case-sensitive.
+        o_results.CheckState = CheckFormat(ReadFromRegistry("Auto_DisplayResults"))
         txt_days.Text = ReadFromRegistry("StartDays")
-        If ReadFromRegistry("launchCachePath") Is Nothing Then
-            WriteToRegistry("launchCachePath", "C:\Program Files\CCP\EVE\Cache")
-            txt_path.Text = ReadFromRegistry("launchCachePath")
+        If ReadFromRegistry("launchcachepath") Is Nothing Then
+            WriteToRegistry("launchcachepath", "C:\Program Files\CCP\EVE\Cache")
+            txt_path.Text = ReadFromRegistry("launchcachepath")
         Else
-            txt_path.Text = ReadFromRegistry("launchCachePath")
+            txt_path.Text = ReadFromRegistry("launchcachepath")
         End If
         If ReadFromRegistry("launchClientPath") Is Nothing Then
             WriteToRegistry("launchClientPath", "C:\Program Files\CCP\EVE\eve.exe")
@@ -172,7 +171,7 @@ Public Class frmoptions
         ' The day count is stored as the raw text, so an empty box is saved as empty.
         WriteToRegistry("StartDays", txt_days.Text)
         WriteToRegistry("Auto_DisplayResults", o_results.CheckState)
-        WriteToRegistry("launchCachePath", txt_path.Text)
+        WriteToRegistry("launchcachepath", txt_path.Text)
         WriteToRegistry("launchClientPath", txt_client.Text)
         WriteToRegistry("launchclientsettings", c_clientsettings.CheckState)
         WriteToRegistry("launchgameoptions", c_gameoptions.CheckState)
