@@ -39,8 +39,10 @@ Module ApiHitTestHandling
         'Message related Function 
         If m.Msg = WM_NCHITTEST Then
 
-            ' LParam packs screen coordinates, x in the low word and y in the high word.
-            Dim p As New System.Drawing.Point(m.LParam.ToInt32)
+            ' LParam packs screen coordinates, x in the low word and y in the high word. Only its
+            ' low 32 bits count; a 64-bit process may get them zero-extended, so they are taken
+            ' with a shift rather than a checked conversion.
+            Dim p As New System.Drawing.Point(CInt((m.LParam.ToInt64 << 32) >> 32))
             p = fParent.PointToClient(p)
             ' CaptionRectangle is in client coordinates.
             If CaptionRectangle.Contains(p) Then

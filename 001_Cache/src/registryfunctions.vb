@@ -10,12 +10,14 @@ Module registryfunctions
         regKey = Registry.CurrentUser
         regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
         regSubKey.SetValue(Keyname, Value)
+        regSubKey.Close()
     End Sub
 
     Public Function ReadFromRegistry(ByVal KeyName)
         regKey = Registry.CurrentUser
         regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
-        Return regSubKey.GetValue(KeyName)
+        ReadFromRegistry = regSubKey.GetValue(KeyName)
+        regSubKey.Close()
     End Function
     Public Function CheckFormat(ByVal KeyInfo)
         ' Only the exact text "Checked" gives 1; anything else, including Nothing, gives 0.
@@ -51,20 +53,18 @@ Module registryfunctions
 
     End Function
     Public Function DeleteFolder(ByVal strPath As String) As Boolean
-        If System.IO.Directory.Exists(strPath) Then
-
-            ' The log line reflects whether the folder existed beforehand; the Boolean result
-            ' reports whether the recursive delete succeeded.
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + strPath)
-        Else
+        If Not System.IO.Directory.Exists(strPath) Then
             ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " & strPath)
 
         End If
         Dim objDirectory As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(strPath)
+        ' The log line follows the recursive delete, so a folder that stays is not listed as deleted.
         Try
             objDirectory.Delete(True)
+            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + strPath)
             Return True
         Catch
+            If System.IO.Directory.Exists(strPath) Then ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Could Not Delete: " + strPath)
             Return False
         End Try
 

@@ -12,6 +12,7 @@ Module registryfunctions
         regKey = Registry.CurrentUser
         regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
         regSubKey.SetValue(Keyname, Value)
+        regSubKey.Close()
     End Sub
 
     Function ReadFromRegistry(ByVal KeyName)
@@ -22,6 +23,7 @@ Module registryfunctions
         regSubKey = regKey.CreateSubKey("VelbeLix: Cache Cleaner")
         ' Returns Nothing when the value name was never written, and CheckFormat then gives 0.
         ReadFromRegistry = regSubKey.GetValue(KeyName)
+        regSubKey.Close()
     End Function
 
     Function CheckFormat(ByVal KeyInfo)
@@ -55,18 +57,17 @@ Module registryfunctions
     End Function
 
     Function DeleteFolder(ByVal strPath As String) As Boolean
-        If System.IO.Directory.Exists(strPath) Then
-            ' This entry records only whether the folder existed. The return value tells whether
-            ' the delete worked.
-            ResultMsg = ResultMsg + vbCrLf + "Deleted: " + strPath
-        Else
+        If Not System.IO.Directory.Exists(strPath) Then
             ResultMsg = ResultMsg + vbCrLf + "Did Not Exist: " + strPath
         End If
         Dim di As New System.IO.DirectoryInfo(strPath)
+        ' The entry follows the delete, so a folder that stays is not listed as deleted.
         Try
             di.Delete(True)
+            ResultMsg = ResultMsg + vbCrLf + "Deleted: " + strPath
             Return True
         Catch
+            If System.IO.Directory.Exists(strPath) Then ResultMsg = ResultMsg + vbCrLf + "Could Not Delete: " + strPath
             Return False
         End Try
     End Function
