@@ -81,7 +81,7 @@ Public Class frmclean
 
     End Sub
 
-    Private Sub ProgressBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles f_prog.Click
+    Private Sub f_prog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles f_prog.Click
 
     End Sub
 

@@ -18,15 +18,11 @@ Public Class frmmain
     End Sub
 
     Private _StartXY As Point
-    Private Sub frmclean_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim rightoffset As Integer
-        Dim bottomoffset As Integer
+    Private Sub frmmain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' _StartXY is still (0,0) during Load. So Left does not change and Top drops by 150, which
         ' moves the form up 150 pixels from the centered start.
-        rightoffset = 0 - _StartXY.X
-        bottomoffset = -150 - _StartXY.Y
-        Me.Left = Me.Left + rightoffset 'move form Left - pixels
-        Me.Top = Me.Top + bottomoffset 'move form Down - pixels
+        Me.Left = Me.Left + (0 - _StartXY.X)
+        Me.Top = Me.Top + (-150 - _StartXY.Y)
         _StartXY = Control.MousePosition
 
 
@@ -40,23 +36,23 @@ Public Class frmmain
         ' Cleaning runs from a timer rather than from Load, so the form can appear before the
         ' deletions start.
         t_init.Enabled = True
-        Dim z As Integer = 0
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchclientsettings")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchgameoptions")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchbrowsersettings")) = 1 Then z += 1
+        Dim cleansize As Integer = 0
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchclientsettings")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchgameoptions")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchbrowsersettings")) = 1 Then cleansize += 1
         ' Pictures adds 2 because this option deletes both the pictures and texture folders, and
         ' each one moves the bar by one. Maximum must cover every step, or setting Value past it
-        ' throws. With all nine options on, z is 10.
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchcachedpictures")) = 1 Then z += 2
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchmachonet")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchmapdata")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchshaderdata")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchfontdata")) = 1 Then z += 1
-        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchtempdata")) = 1 Then z += 1
-        f_prog.Maximum = z
+        ' throws. With all nine options on, cleansize is 10.
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchcachedpictures")) = 1 Then cleansize += 2
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchmachonet")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchmapdata")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchshaderdata")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchfontdata")) = 1 Then cleansize += 1
+        If registryfunctions.FormatCheck(registryfunctions.ReadFromRegistry("launchtempdata")) = 1 Then cleansize += 1
+        f_prog.Maximum = cleansize
     End Sub
 
-    Private Sub ProgressBar1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles f_prog.Click
+    Private Sub f_prog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles f_prog.Click
 
     End Sub
 
@@ -223,12 +219,12 @@ Public Class frmmain
 
     ''' <summary>
     ''' Stopping the timer first keeps it from firing again while the client runs. The form closes
-    ''' only after ShellandWait returns, and closing the main form ends Application.Run and the
+    ''' only after StartProcess returns, and closing the main form ends Application.Run and the
     ''' launcher.
     ''' </summary>
     Private Sub t_launch_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_launch.Tick
         t_launch.Enabled = False
-        registryfunctions.ShellandWait(registryfunctions.ReadFromRegistry("launchClientPath"))
+        registryfunctions.StartProcess(registryfunctions.ReadFromRegistry("launchClientPath"))
         Me.Close()
     End Sub
 

@@ -72,7 +72,7 @@ Module registryfunctions
         End Try
     End Function
 
-    Sub ShellandWait(ByVal ProcessPath As String)
+    Sub StartProcess(ByVal ProcessPath As String)
         Try
             Dim myProcess As New Process()
             myProcess.StartInfo.FileName = ProcessPath
