@@ -42,13 +42,13 @@ Public Class frmoptions
     End Sub
 
     ''' <summary>
-    ''' Only digits and Backspace (character code 8) are accepted; with MaxLength 3 a typed value
+    ''' Only digits and Backspace are accepted; with MaxLength 3 a typed value
     ''' stays within 0 to 999, and the box can still be left empty.
     ''' </summary>
     Private Sub txt_days_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_days.KeyPress
         If Char.IsDigit(e.KeyChar) Then
             e.Handled = False
-        ElseIf Asc(e.KeyChar) = 8 Then
+        ElseIf e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -56,7 +56,6 @@ Public Class frmoptions
     End Sub
 
     Private Sub frmoptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim leadday As Integer
         Dim sDate As Date = Date.Today
         Dim sDatestor As Date
         ' A missing clean date is seeded with today, so the first run counts from the day the
@@ -66,14 +65,10 @@ Public Class frmoptions
             sDatestor = sDate
         Else : sDatestor = ReadFromRegistry("launchCleanDate")
         End If
-        leadday = 5
-        Dim iDifferenceX, iDifferenceY As Integer
         ' _StartXY is only assigned after this point, so here it is still (0,0): the form moves 20
         ' right and 20 down from its centred start, e.g. Left 300 becomes 320.
-        iDifferenceX = 20 - _StartXY.X
-        iDifferenceY = 20 - _StartXY.Y
-        Me.Left = Me.Left + iDifferenceX
-        Me.Top = Me.Top + iDifferenceY
+        Me.Left = Me.Left + (20 - _StartXY.X)
+        Me.Top = Me.Top + (20 - _StartXY.Y)
         _StartXY = System.Windows.Forms.Control.MousePosition
         ' A missing or unknown StartMode falls back to the first option, the same as mode 1.
         If ReadFromRegistry("StartMode") = 1 Then
@@ -159,13 +154,13 @@ Public Class frmoptions
         ' The three radio buttons share one container, so at most one is checked and sTimer takes
         ' 1, 2 or 3 to match the values read back on load.
         If r_time.Checked = True Then
-            sTimer = CStr(1)
+            sTimer = "1"
         End If
         If r_time2.Checked = True Then
-            sTimer = CStr(2)
+            sTimer = "2"
         End If
         If r_time3.Checked = True Then
-            sTimer = CStr(3)
+            sTimer = "3"
         End If
         WriteToRegistry("StartMode", sTimer)
         ' The day count is stored as the raw text, so an empty box is saved as empty.

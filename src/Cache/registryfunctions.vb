@@ -33,9 +33,9 @@ Module registryfunctions
             System.IO.File.Delete(FileName)
             ' Each entry starts with CR LF and is appended, so the log grows until ResultMsg is
             ' reset elsewhere.
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + FileName)
+            ResultMsg = ResultMsg & vbCrLf & "Deleted: " + FileName
         Else
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " + FileName)
+            ResultMsg = ResultMsg & vbCrLf & "Did Not Exist: " + FileName
 
 
         End If
@@ -44,9 +44,9 @@ Module registryfunctions
         If System.IO.Directory.Exists(FolderName) Then
             ' This non-recursive delete only removes an empty folder.
             System.IO.Directory.Delete(FolderName)
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + FolderName)
+            ResultMsg = ResultMsg & vbCrLf & "Deleted: " + FolderName
         Else
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " + FolderName)
+            ResultMsg = ResultMsg & vbCrLf & "Did Not Exist: " + FolderName
 
 
         End If
@@ -54,17 +54,17 @@ Module registryfunctions
     End Function
     Public Function DeleteFolder(ByVal strPath As String) As Boolean
         If Not System.IO.Directory.Exists(strPath) Then
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Did Not Exist: " & strPath)
+            ResultMsg = ResultMsg & vbCrLf & "Did Not Exist: " & strPath
 
         End If
         Dim objDirectory As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(strPath)
         ' The log line follows the recursive delete, so a folder that stays is not listed as deleted.
         Try
             objDirectory.Delete(True)
-            ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Deleted: " + strPath)
+            ResultMsg = ResultMsg & vbCrLf & "Deleted: " + strPath
             Return True
         Catch
-            If System.IO.Directory.Exists(strPath) Then ResultMsg = ResultMsg & Chr(13) & Chr(10) & ("Could Not Delete: " + strPath)
+            If System.IO.Directory.Exists(strPath) Then ResultMsg = ResultMsg & vbCrLf & "Could Not Delete: " + strPath
             Return False
         End Try
 
