@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class frmabout
     Inherits System.Windows.Forms.Form
-    Dim f0 As frmmain
+    Dim frm_main As frmmain
     Dim _StartXY As Point
 
 #Region " Windows Form Designer generated code "

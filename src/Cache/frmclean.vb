@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class frmclean
     Inherits System.Windows.Forms.Form
-    Dim f0 As frmmain
+    Dim frm_main As frmmain
     Dim _StartXY As Point
 
 #Region " Windows Form Designer generated code "
@@ -19,13 +19,13 @@ Public Class frmclean
 
     End Sub
     ''' <summary>
-    ''' Load and the timer read the main form's checkboxes and path through f0, so this form has to
-    ''' be made with this constructor.
+    ''' Load and the timer read the main form's checkboxes and path through frm_main, so this form
+    ''' has to be made with this constructor.
     ''' </summary>
     Public Sub New(ByVal form As frmmain)
         Me.New()
 
-        f0 = form
+        frm_main = form
     End Sub
 
 #End Region
@@ -47,31 +47,31 @@ Public Class frmclean
         ' two because both pictures and texture are deleted. Example: game options plus pictures
         ' give a maximum of 3.
         cleansize = 0
-        If Me.f0.c_clientsettings.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_clientsettings.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_gameoptions.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_gameoptions.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_browsersettings.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_browsersettings.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_cachedpictures.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_cachedpictures.CheckState = CheckState.Checked Then
             cleansize = cleansize + 2
         End If
-        If Me.f0.c_machonet.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_machonet.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_mapdata.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_mapdata.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_shaderdata.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_shaderdata.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_fontdata.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_fontdata.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
-        If Me.f0.c_tempdata.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_tempdata.CheckState = CheckState.Checked Then
             cleansize = cleansize + 1
         End If
 
@@ -93,62 +93,62 @@ Public Class frmclean
         ' The timer is switched off first so the deleting runs only once.
         Me.t_init.Enabled = False
         ResultMsg = "Cache has been successfully cleaned." & vbNewLine & vbNewLine & "Results:" & vbNewLine
-        If Me.f0.c_clientsettings.CheckState = CheckState.Checked Then
+        If Me.frm_main.c_clientsettings.CheckState = CheckState.Checked Then
             ' Each path is txt_path followed by a backslash and a fixed name.
-            DeleteFile(Me.f0.txt_path.Text & "\prefs.ini")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\prefs.ini"
+            DeleteFile(Me.frm_main.txt_path.Text & "\prefs.ini")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\prefs.ini"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_gameoptions.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\settings")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\settings"
+        If Me.frm_main.c_gameoptions.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\settings")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\settings"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_browsersettings.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\browser")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\browser"
+        If Me.frm_main.c_browsersettings.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\browser")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\browser"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_cachedpictures.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\pictures")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\pictures"
+        If Me.frm_main.c_cachedpictures.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\pictures")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\pictures"
             Me.f_prog.Value = Me.f_prog.Value + 1
-            DeleteFolder(Me.f0.txt_path.Text & "\texture")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\texture"
-            Me.f_prog.Value = Me.f_prog.Value + 1
-        End If
-        If Me.f0.c_machonet.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\machonet")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\machonet"
+            DeleteFolder(Me.frm_main.txt_path.Text & "\texture")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\texture"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_mapdata.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\map")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\map"
+        If Me.frm_main.c_machonet.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\machonet")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\machonet"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_shaderdata.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\shader")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\shader"
+        If Me.frm_main.c_mapdata.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\map")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\map"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_fontdata.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\fonts")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\fonts"
+        If Me.frm_main.c_shaderdata.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\shader")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\shader"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
-        If Me.f0.c_tempdata.CheckState = CheckState.Checked Then
-            DeleteFolder(Me.f0.txt_path.Text & "\temp")
-            Me.lbl_now.Text = Me.f0.txt_path.Text & "\temp"
+        If Me.frm_main.c_fontdata.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\fonts")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\fonts"
+            Me.f_prog.Value = Me.f_prog.Value + 1
+        End If
+        If Me.frm_main.c_tempdata.CheckState = CheckState.Checked Then
+            DeleteFolder(Me.frm_main.txt_path.Text & "\temp")
+            Me.lbl_now.Text = Me.frm_main.txt_path.Text & "\temp"
             Me.f_prog.Value = Me.f_prog.Value + 1
         End If
 
-        Me.lbl_now.Text = "Completed clean for: " & Me.f0.txt_path.Text
+        Me.lbl_now.Text = "Completed clean for: " & Me.frm_main.txt_path.Text
         MsgBox(ResultMsg, MsgBoxStyle.Information, "Cleaning Result")
 
         ' This lets the user start another clean from the main form.
-        Me.f0.btn_clean.Enabled = True
+        Me.frm_main.btn_clean.Enabled = True
         Me.Hide()
-        Me.f0.BringToFront()
+        Me.frm_main.BringToFront()
     End Sub
 End Class

@@ -16,9 +16,9 @@ Public Class frmmain
     ''' Each field holds at most one live instance, so a second click reuses the open window instead
     ''' of opening another.
     ''' </summary>
-    Private WithEvents F2 As frmabout
-    Private WithEvents F3 As frmoptions
-    Private WithEvents F4 As frmclean
+    Private WithEvents frm_about As frmabout
+    Private WithEvents frm_options As frmoptions
+    Private WithEvents frm_clean As frmclean
     ''' <summary>
     ''' _StartXY is in screen coordinates; _rec is in client coordinates.
     ''' </summary>
@@ -170,34 +170,34 @@ Public Class frmmain
     Private Sub btn_about_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_about.Click
         ' A form shown with Show is disposed when it closes. IsDisposed therefore means a new
         ' instance is needed.
-        If Not IsNothing(F2) Then
-            If Not F2.IsDisposed Then
+        If Not IsNothing(frm_about) Then
+            If Not frm_about.IsDisposed Then
                 ' The window is restored first, because bringing a minimized window to the front
                 ' would leave it minimized.
-                F2.WindowState = FormWindowState.Normal
-                F2.BringToFront()
+                frm_about.WindowState = FormWindowState.Normal
+                frm_about.BringToFront()
             Else
-                F2 = New frmabout
-                F2.Show()
+                frm_about = New frmabout
+                frm_about.Show()
             End If
         Else
-            F2 = New frmabout
-            F2.Show()
+            frm_about = New frmabout
+            frm_about.Show()
         End If
     End Sub
 
     Private Sub btn_options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_options.Click
-        If Not IsNothing(F3) Then
-            If Not F3.IsDisposed Then
-                F3.WindowState = FormWindowState.Normal
-                F3.BringToFront()
+        If Not IsNothing(frm_options) Then
+            If Not frm_options.IsDisposed Then
+                frm_options.WindowState = FormWindowState.Normal
+                frm_options.BringToFront()
             Else
-                F3 = New frmoptions
-                F3.Show()
+                frm_options = New frmoptions
+                frm_options.Show()
             End If
         Else
-            F3 = New frmoptions
-            F3.Show()
+            frm_options = New frmoptions
+            frm_options.Show()
         End If
 
     End Sub
@@ -246,9 +246,9 @@ Public Class frmmain
     ''' Saves the path and every option state for the next run.
     ''' </summary>
     Private Sub frmmain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        If Not IsNothing(F2) Then
-            F2.Close()
-            If F2.IsDisposed Then F2.Close()
+        If Not IsNothing(frm_about) Then
+            frm_about.Close()
+            If frm_about.IsDisposed Then frm_about.Close()
         End If
         ' The path is saved exactly as typed.
         registryfunctions.WriteToRegistry("CachePath", txt_path.Text)

@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class frmoptions
 
-    Private f0 As frmmain ' FORM 0
+    Private frm_main As frmmain
     Private _StartXY As Point
 
     Public Sub New()
